@@ -953,3 +953,115 @@ Public Class testDataSet
         End Property
     End Class
 End Class
+
+Namespace testDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes the items table through Npgsql.
+    '''</summary>
+    Partial Public Class itemsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Private ReadOnly Property Adapter() As Global.Npgsql.NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Dim connection As New Global.Npgsql.NpgsqlConnection(Global.WindowsApplication141.My.MySettings.Default.testConnectionString)
+                    Me._adapter = New Global.Npgsql.NpgsqlDataAdapter("SELECT itm FROM items", connection)
+                    Me._adapter.InsertCommand = New Global.Npgsql.NpgsqlCommand("INSERT INTO items (itm) VALUES (@itm)", connection)
+                    Me._adapter.InsertCommand.Parameters.Add("itm", Global.NpgsqlTypes.NpgsqlDbType.Varchar, 255, "itm")
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As testDataSet.itemsDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Reads and writes the vals table through Npgsql; an added row gets back the ky that the database gave it.
+    '''</summary>
+    Partial Public Class valsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Private ReadOnly Property Adapter() As Global.Npgsql.NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Dim connection As New Global.Npgsql.NpgsqlConnection(Global.WindowsApplication141.My.MySettings.Default.testConnectionString)
+                    Me._adapter = New Global.Npgsql.NpgsqlDataAdapter("SELECT ky, val, itm FROM vals", connection)
+                    Me._adapter.InsertCommand = New Global.Npgsql.NpgsqlCommand("INSERT INTO vals (val, itm) VALUES (@val, @itm) RETURNING ky", connection)
+                    Me._adapter.UpdateCommand = New Global.Npgsql.NpgsqlCommand("UPDATE vals SET val = @val, itm = @itm WHERE ky = @Original_ky", connection)
+                    Me._adapter.DeleteCommand = New Global.Npgsql.NpgsqlCommand("DELETE FROM vals WHERE ky = @Original_ky", connection)
+                    For Each command As Global.Npgsql.NpgsqlCommand In New Global.Npgsql.NpgsqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                        command.Parameters.Add("val", Global.NpgsqlTypes.NpgsqlDbType.Varchar, 255, "val")
+                        command.Parameters.Add("itm", Global.NpgsqlTypes.NpgsqlDbType.Varchar, 255, "itm")
+                    Next
+                    For Each command As Global.Npgsql.NpgsqlCommand In New Global.Npgsql.NpgsqlCommand() {Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
+                        command.Parameters.Add("Original_ky", Global.NpgsqlTypes.NpgsqlDbType.Integer, 0, "ky").SourceVersion = Global.System.Data.DataRowVersion.Original
+                    Next
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As testDataSet.valsDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Saves the changes of both tables in an order that keeps the itemsvals reference whole.
+    '''</summary>
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property itemsTableAdapter() As itemsTableAdapter
+        
+        Public Property valsTableAdapter() As valsTableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        '''<summary>
+        '''Writes added rows (items first), then changed rows, then deleted rows (vals first), and returns the number of rows written.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As testDataSet) As Integer
+            Dim result As Integer = 0
+            result = (result + Me.itemsTableAdapter.Update(dataSet.items.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)))
+            result = (result + Me.valsTableAdapter.Update(dataSet.vals.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)))
+            result = (result + Me.itemsTableAdapter.Update(dataSet.items.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)))
+            result = (result + Me.valsTableAdapter.Update(dataSet.vals.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)))
+            result = (result + Me.valsTableAdapter.Update(dataSet.vals.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)))
+            result = (result + Me.itemsTableAdapter.Update(dataSet.items.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)))
+            Return result
+        End Function
+        
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace

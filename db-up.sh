@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Brings up the PostgreSQL database `test` on localhost for the program and the tests:
+# starts a cluster of the project's own when none answers, then creates the database
+# and loads src/schema.sql when the database is missing. Safe to run again.
+set -euo pipefail
+here=$(cd "$(dirname "$0")" && pwd)
+data=${PGDATA_DIR:-/var/tmp/backend-pgdata}
+bin=$(ls -d /usr/lib/postgresql/*/bin | sort -V | tail -n 1)
+as_postgres() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi; }
+
+if ! pg_isready -q -h localhost; then
+    if [ ! -s "$data/PG_VERSION" ]; then
+        mkdir -p "$data"
+        [ "$(id -u)" = 0 ] && chown postgres "$data"
+        as_postgres "$bin/initdb" -D "$data" -U postgres --auth=trust >/dev/null
+    fi
+    as_postgres "$bin/pg_ctl" -D "$data" -l "$data/server.log" -o "-c listen_addresses=localhost -k /tmp" -w start >/dev/null
+fi
+
+if ! psql -h localhost -U postgres -tAc "SELECT 1 FROM pg_database WHERE datname = 'test'" | grep -q 1; then
+    psql -h localhost -U postgres -qc "CREATE DATABASE test"
+    psql -h localhost -U postgres -d test -q -v ON_ERROR_STOP=1 -f "$here/src/schema.sql"
+fi
