@@ -3,12 +3,14 @@ Public Class Form1
 
     Private Sub ValsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValsBindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.EndGridEdit(sender, e)
         Me.ValsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.TestDataSet)
 
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ValsDataGridView.AllowUserToAddRows = False
         ' Items load first so the combo column can match every itm value.
         Me.ItemsTableAdapter.Fill(Me.TestDataSet.items)
         Me.ValsTableAdapter.Fill(Me.TestDataSet.vals)
@@ -27,8 +29,37 @@ Public Class Form1
             If ComboBox IsNot Nothing Then
                 ' DropDown style lets the user type an item that is not yet in the list.
                 ComboBox.DropDownStyle = ComboBoxStyle.DropDown
+                Me.BeginInvoke(New MethodInvoker(Sub() ComboBox.Focus()))
             End If
             AddHandler ComboBox.LostFocus, New EventHandler(AddressOf AddItem)
+        End If
+    End Sub
+
+    Private Sub ValsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ValsBindingSource.ListChanged
+        ' Under Mono the position follows neither an added row nor the row shown after a delete,
+        ' and the grid shows a committed added row twice until it is rebuilt.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            If DirectCast(Me.ValsBindingSource(e.NewIndex), DataRowView).IsNew Then
+                Me.ValsBindingSource.Position = e.NewIndex
+            Else
+                Me.BeginInvoke(New MethodInvoker(Sub() Me.ValsBindingSource.ResetBindings(False)))
+            End If
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso e.NewIndex < Me.ValsBindingSource.Count Then
+            Me.ValsBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
+    Private Sub EndGridEdit(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorDeleteItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click
+        ' Mono's Validate does nothing, and its grid neither gives up the focus nor ends a cell edit before
+        ' the navigator acts: taking the focus lets an itm being typed lose it (AddItem), EndEdit commits the cell.
+        Me.ValsDataGridView.Focus()
+        Me.ValsDataGridView.EndEdit()
+    End Sub
+
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's BindingNavigator does not take a typed position.
+        If e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.BindingNavigatorPositionItem.Text) Then
+            Me.ValsBindingSource.Position = CInt(Me.BindingNavigatorPositionItem.Text) - 1
         End If
     End Sub
 
