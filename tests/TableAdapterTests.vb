@@ -35,7 +35,7 @@ Public Class TableAdapterTests
 
         Assert.Equal(4, Manager.UpdateAll(DataSet))
 
-        Assert.Equal(itm, Scalar("SELECT itm FROM vals WHERE ky = @p0 AND val = 'new'", added.ky))
+        Assert.Equal(itm, Scalar("SELECT itm FROM vals WHERE ky = @p0 AND val = @p1", added.ky, "new"))
         Assert.Equal("after", Scalar("SELECT val FROM vals WHERE ky = @p0", changed))
         Assert.Null(Scalar("SELECT ky FROM vals WHERE ky = @p0", deleted))
         Assert.False(DataSet.HasChanges())
