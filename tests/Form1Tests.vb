@@ -28,11 +28,16 @@ Public Class Form1Tests
         Click(form.BindingNavigatorAddNewItem)
         Assert.Equal(form.ValsBindingSource.Count - 1, form.ValsBindingSource.Position)
         Dim row = form.ValsDataGridView.Rows(form.ValsBindingSource.Position)
+        TypeVal(form, row, val)
+        Return row
+    End Function
+
+    ''' <summary>Types a val into the row's val cell, leaving it in edit.</summary>
+    Private Shared Sub TypeVal(ByVal form As Form1, ByVal row As DataGridViewRow, ByVal val As String)
         form.ValsDataGridView.CurrentCell = row.Cells(1)
         form.ValsDataGridView.BeginEdit(True)
         form.ValsDataGridView.EditingControl.Text = val
-        Return row
-    End Function
+    End Sub
 
     ''' <summary>Opens the itm cell's drop-down editor of the row.</summary>
     Private Shared Function EditItm(ByVal form As Form1, ByVal row As DataGridViewRow) As ComboBox
@@ -128,9 +133,7 @@ Public Class Form1Tests
         Dim name = NewName()
         Dim changed = AddVal("before", name)
         Using form = Open()
-            form.ValsDataGridView.CurrentCell = RowOf(form, changed).Cells(1)
-            form.ValsDataGridView.BeginEdit(True)
-            form.ValsDataGridView.EditingControl.Text = name
+            TypeVal(form, RowOf(form, changed), name)
             AddRow(form, name & "+")
             Click(form.ValsBindingNavigatorSaveItem)
             Assert.Equal(form.ValsBindingSource.Count, form.ValsDataGridView.Rows.Count)
