@@ -46,7 +46,7 @@ Partial Class Form1
         Me.ItemsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.ItmDataGridViewComboBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         CType(Me.TestDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ValsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ValsBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -195,7 +195,7 @@ Partial Class Form1
         '
         Me.ValsDataGridView.AutoGenerateColumns = False
         Me.ValsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ValsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
+        Me.ValsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.ItmDataGridViewComboBoxColumn})
         Me.ValsDataGridView.DataSource = Me.ValsBindingSource
         Me.ValsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ValsDataGridView.Location = New System.Drawing.Point(0, 25)
@@ -220,17 +220,17 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn2.HeaderText = "val"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
-        'DataGridViewTextBoxColumn3
+        'ItmDataGridViewComboBoxColumn
         '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "itm"
-        Me.DataGridViewTextBoxColumn3.DataSource = Me.ItemsBindingSource
-        Me.DataGridViewTextBoxColumn3.DisplayMember = "itm"
-        Me.DataGridViewTextBoxColumn3.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.ComboBox
-        Me.DataGridViewTextBoxColumn3.HeaderText = "itm"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.DataGridViewTextBoxColumn3.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.DataGridViewTextBoxColumn3.ValueMember = "itm"
+        Me.ItmDataGridViewComboBoxColumn.DataPropertyName = "itm"
+        Me.ItmDataGridViewComboBoxColumn.DataSource = Me.ItemsBindingSource
+        Me.ItmDataGridViewComboBoxColumn.DisplayMember = "itm"
+        Me.ItmDataGridViewComboBoxColumn.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.ComboBox
+        Me.ItmDataGridViewComboBoxColumn.HeaderText = "itm"
+        Me.ItmDataGridViewComboBoxColumn.Name = "ItmDataGridViewComboBoxColumn"
+        Me.ItmDataGridViewComboBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.ItmDataGridViewComboBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.ItmDataGridViewComboBoxColumn.ValueMember = "itm"
         '
         'Form1
         '
@@ -274,6 +274,6 @@ Partial Class Form1
     Friend WithEvents ItemsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents ItmDataGridViewComboBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
 
 End Class
