@@ -19,8 +19,8 @@ Public Class Form1
 
     Private Sub ValsDataGridView_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles ValsDataGridView.CellBeginEdit
         RN = -1
-        ' RN is -1 except while editing column 2.
-        If e.ColumnIndex = 2 Then RN = e.RowIndex
+        ' RN is -1 except while editing the itm column.
+        If e.ColumnIndex = ItmDataGridViewComboBoxColumn.Index Then RN = e.RowIndex
     End Sub
 
     Private Sub ValsDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ValsDataGridView.EditingControlShowing
@@ -77,7 +77,7 @@ Public Class Form1
         If TestDataSet.items.Select(Q).Length = 0 Then
             If S.Trim = "" Then Exit Sub
             TestDataSet.items.AdditemsRow(S)
-            ValsDataGridView.Rows(RN).Cells(2).Value = S
+            ValsDataGridView.Rows(RN).Cells(ItmDataGridViewComboBoxColumn.Index).Value = S
         End If
 
     End Sub
