@@ -8,13 +8,19 @@ data=${PGDATA_DIR:-/var/tmp/backend-pgdata}
 bin=$(ls -d /usr/lib/postgresql/*/bin | sort -V | tail -n 1)
 as_postgres() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi; }
 
-if ! pg_isready -q -h localhost; then
-    if [ ! -s "$data/PG_VERSION" ]; then
-        mkdir -p "$data"
-        [ "$(id -u)" = 0 ] && chown postgres "$data"
-        as_postgres "$bin/initdb" -D "$data" -U postgres --auth=trust >/dev/null
+# Starts (first creating) a cluster in folder $1, its socket in that folder too.
+start() {
+    if [ ! -s "$1/PG_VERSION" ]; then
+        mkdir -p "$1"
+        [ "$(id -u)" = 0 ] && chown postgres "$1"
+        as_postgres "$bin/initdb" -D "$1" -U postgres --auth=trust >/dev/null
     fi
-    as_postgres "$bin/pg_ctl" -D "$data" -l "$data/server.log" -o "-c listen_addresses=localhost -k /tmp" -w start >/dev/null
+    as_postgres "$bin/pg_ctl" -D "$1" -l "$1/server.log" -o "-c listen_addresses=localhost -k $1" -w start >/dev/null
+}
+
+if ! pg_isready -q -h localhost; then
+    # A server that this shell can't reach (another sandbox's) may hold the folder: then a new one.
+    start "$data" || start "$(mktemp -d /var/tmp/backend-pgdata.XXXXXX)"
 fi
 
 if ! psql -h localhost -U postgres -tAc "SELECT 1 FROM pg_database WHERE datname = 'test'" | grep -q 1; then
